@@ -9,7 +9,7 @@ Imports System.Management 'Для работы с WMI Query
 ''' </summary>
 Public Class Main
     ''' <summary>
-    ''' When this is not empty, Button1_Click selects the ComboBox1 item equal to it. An empty or
+    ''' When this is not empty, SelectBOG selects the ComboBox1 item equal to it. An empty or
     ''' Nothing value skips that step, because Nothing = "" is True in VB.
     ''' </summary>
     Public BOG As String
@@ -285,25 +285,7 @@ Public Class Main
 
 
         'Если задана переменная BOG, выделить её в списке ошибок
-        If BOG = "" Then
-            'Пустота
-        Else
-            Dim Combo As Integer
-            Dim Z As Integer
-            Dim k As Integer
-            ' Every item is compared with BOG. If more than one matched, the last match would stay
-            ' selected.
-            Combo = ComboBox1.Items.Count
-            k = 0
-            For Z = 0 To Combo - 1
-                ' Items(Z) is an Object, so this compares by late binding against the string in
-                ' BOG.
-                If BOG = ComboBox1.Items(Z) Then 'Значение Х
-                    ComboBox1.SelectedIndex = Z 'Выделяем найденный айтем в списке
-                    TabPage1.Show()
-                End If
-            Next
-        End If
+        SelectBOG()
 
         'Расшифровка мини дампов
         Dim aAutorName As String
@@ -388,6 +370,32 @@ Public Class Main
 
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' Selects the ComboBox1 item equal to BOG and brings the BSoD tab to the front. Called by
+    ''' Button1_Click and by Find.
+    ''' </summary>
+    Public Sub SelectBOG()
+        If BOG = "" Then
+            'Пустота
+        Else
+            Dim Combo As Integer
+            Dim Z As Integer
+            Dim k As Integer
+            ' Every item is compared with BOG. If more than one matched, the last match would stay
+            ' selected.
+            Combo = ComboBox1.Items.Count
+            k = 0
+            For Z = 0 To Combo - 1
+                ' Items(Z) is an Object, so this compares by late binding against the string in
+                ' BOG.
+                If BOG = ComboBox1.Items(Z) Then 'Значение Х
+                    ComboBox1.SelectedIndex = Z 'Выделяем найденный айтем в списке
+                    TabControl1.SelectedTab = TabPage1
+                End If
+            Next
+        End If
     End Sub
 
     Private Sub ВыходToolStripMenuItem_Click(ByVal sender As System.Object, _
