@@ -300,7 +300,7 @@ Public Class Main
 
         If stat = False Then
 
-            dFiles = DirInfo.GetFiles("*.dmp")
+            dFiles = New DirectoryInfo(curentDirectory).GetFiles("*.dmp")
 
             For Each dInfo In dFiles
 
@@ -413,6 +413,18 @@ Public Class Main
         Me.Show()
         Me.StartPosition = FormStartPosition.CenterScreen
 
+    End Sub
+
+    ''' <summary>
+    ''' Closing the window with its title-bar button puts the program in the tray. Файл → Выход and
+    ''' the tray's Выход end it through Application.Exit.
+    ''' </summary>
+    Private Sub Main_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
+        If e.CloseReason = CloseReason.UserClosing Then
+            e.Cancel = True
+            Me.Hide()
+            NotifyIcon1.Visible = True
+        End If
     End Sub
 
     Private Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
