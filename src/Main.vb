@@ -223,11 +223,9 @@ Public Class Main
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim curentDirectory As String = Environment.SystemDirectory
-        ' This takes the first 10 characters of the system folder path, for example
-        ' "C:\Windows\system32" becomes "C:\Windows". It assumes the Windows folder path is
-        ' exactly 10 characters long. Substring throws ArgumentOutOfRangeException if the path is
-        ' shorter.
-        curentDirectory = curentDirectory.Substring(0, 10)
+        ' The Windows folder is the parent of the system folder, for example
+        ' "C:\Windows\system32" becomes "C:\Windows".
+        curentDirectory = Path.GetDirectoryName(curentDirectory)
 
         'Проверка папки мини дамп
         Dim DirInfo As New System.IO.DirectoryInfo(curentDirectory & "\Minidump")
@@ -290,7 +288,7 @@ Public Class Main
         'Расшифровка мини дампов
         Dim aAutorName As String
 
-        ' Dumps are moved into the startup folder so the acd.exe command line can name them by a
+        ' Dumps are copied into the startup folder so the acd.exe command line can name them by a
         ' fixed file name.
         aAutorName = System.Windows.Forms.Application.StartupPath()
 
@@ -307,11 +305,16 @@ Public Class Main
                 Label1.Text = "Идет расшифровка..."
 
                 'Дужне поменятся местами файлы (1 файл это файл из системы, а 2 файл это тот что сохраняется)
-                MoveFile(curentDirectory & "\MEMORY.DMP", aAutorName & "\mini.dmp")
+                CopyFile(curentDirectory & "\MEMORY.DMP", aAutorName & "\mini.dmp", False)
 
                 Dim WSH2 As New IWshRuntimeLibrary.WshShellClass
 
-                WSH2.Exec(("acd.exe mini.dmp"))
+                ' Exec returns at once: wait until acd.exe has ended (Status 0 is WshRunning)
+                ' before its text is read from the clipboard.
+                Dim Decoder As IWshRuntimeLibrary.WshExec = WSH2.Exec(("acd.exe mini.dmp"))
+                Do While Decoder.Status = 0
+                    System.Threading.Thread.Sleep(100)
+                Loop
 
                 Dim UStrip As Object
 
@@ -339,16 +342,20 @@ Public Class Main
 
                 Label1.Text = "Идет расшифровка..."
 
-                ' MoveFile moves the dump rather than copying it, so it leaves the Minidump
-                ' folder. Every dump goes to the same target name, mini.dmp.
-                MoveFile(curentDirectory & "\Minidump" & "\" & dInfo.Name, aAutorName & "\mini.dmp")
+                ' The dump is copied, so it stays in the Minidump folder. Every dump goes to the
+                ' same target name, mini.dmp, which each copy overwrites.
+                CopyFile(curentDirectory & "\Minidump" & "\" & dInfo.Name, aAutorName & "\mini.dmp", False)
 
 
                 Dim WSH2 As New IWshRuntimeLibrary.WshShellClass
 
-                ' Exec starts acd.exe and returns without waiting for it to finish. The file name
-                ' on the command line is relative and is resolved against the current directory.
-                WSH2.Exec(("acd.exe mini.dmp"))
+                ' Exec starts acd.exe and returns without waiting for it to finish, so this waits
+                ' until it has ended (Status 0 is WshRunning). The file name on the command line is
+                ' relative and is resolved against the current directory.
+                Dim Decoder As IWshRuntimeLibrary.WshExec = WSH2.Exec(("acd.exe mini.dmp"))
+                Do While Decoder.Status = 0
+                    System.Threading.Thread.Sleep(100)
+                Loop
 
                 Dim UStrip As Object
 
@@ -796,6 +803,15 @@ Public Class Main
     ''' </summary>
     Private Declare Function DeleteFile Lib "kernel32" Alias "DeleteFileA" ( _
     ByVal lpFileName As String) _
+    As Long
+
+    ''' <summary>
+    ''' ANSI entry point like MoveFile. With bFailIfExists False it overwrites the target file.
+    ''' </summary>
+    Private Declare Function CopyFile Lib "kernel32" Alias "CopyFileA" ( _
+    ByVal lpExistingFileName As String, _
+    ByVal lpNewFileName As String, _
+    ByVal bFailIfExists As Boolean) _
     As Long
 
     Private Sub НастройкиОбновленияToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles НастройкиОбновленияToolStripMenuItem.Click

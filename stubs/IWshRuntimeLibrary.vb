@@ -1,8 +1,9 @@
 ' Stand-in for the Windows Script Host COM interop type (IWshRuntimeLibrary). Exec starts the
-' given command line as a process and returns without waiting for it, as the real one does.
+' given command line as a process and returns without waiting for it, as the real one does; the
+' WshExec it returns tells by its Status whether that process still runs.
 Namespace Global.IWshRuntimeLibrary
     Public Class WshShellClass
-        Public Function Exec(ByVal Command As String) As System.Diagnostics.Process
+        Public Function Exec(ByVal Command As String) As WshExec
             Dim line As String = Command.Trim()
             Dim program As String
             Dim arguments As String = ""
@@ -20,7 +21,23 @@ Namespace Global.IWshRuntimeLibrary
             If ending < line.Length Then arguments = line.Substring(ending).Trim()
             Dim info As New System.Diagnostics.ProcessStartInfo(program, arguments)
             info.UseShellExecute = False
-            Return System.Diagnostics.Process.Start(info)
+            Return New WshExec(System.Diagnostics.Process.Start(info))
         End Function
+    End Class
+
+    Public Class WshExec
+        Private ReadOnly started As System.Diagnostics.Process
+
+        Friend Sub New(ByVal started As System.Diagnostics.Process)
+            Me.started = started
+        End Sub
+
+        ' 0 (WshRunning) while the process runs, 1 (WshFinished) once it has ended.
+        Public ReadOnly Property Status As Integer
+            Get
+                If started.HasExited Then Return 1
+                Return 0
+            End Get
+        End Property
     End Class
 End Namespace
