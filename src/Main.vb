@@ -565,7 +565,7 @@ Public Class Main
                     bsod = valr
                 Case "bsod_lan"
                     valr = Node.ChildNodes.Item(0).ChildNodes.Item(0).Value
-                    bsod = valr
+                    bsod_l = valr
 
                 Case "connect"
                     valr = Node.ChildNodes.Item(0).ChildNodes.Item(0).Value
