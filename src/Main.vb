@@ -711,11 +711,13 @@ Public Class Main
         Dim wf As System.Net.Mime.ContentDisposition
         Dim exAtt As System.Net.Mail.Attachment
 
-        ' Plain SMTP on port 25. EnableSsl keeps its default.
+        ' SMTP on port 25 with STARTTLS, so the login and the dump travel encrypted. The account's
+        ' password is not kept in the program: it comes from the ERRORER_SMTP_PASSWORD variable.
         Dim sClient As New System.Net.Mail.SmtpClient("smtp.qip.ru", 25)
-        Dim userInfo As System.Net.NetworkCredential = New System.Net.NetworkCredential("bsod.sender@mail.example", "SMTP_PASSWORD")
+        Dim userInfo As System.Net.NetworkCredential = New System.Net.NetworkCredential("bsod.sender@mail.example", Environment.GetEnvironmentVariable("ERRORER_SMTP_PASSWORD"))
 
         sClient.Credentials = userInfo
+        sClient.EnableSsl = True
 
         Dim eMail As New System.Net.Mail.MailMessage
 
@@ -743,8 +745,15 @@ Public Class Main
         eMail.Attachments.Add(exAtt)
 
         ' Send blocks the UI thread until the server answers. An SmtpException is not caught here,
-        ' so on failure Label1 is not updated.
-        sClient.Send(eMail)
+        ' so on failure Label1 is not updated. Either way the attachment, which holds the dump file
+        ' open, the message and the client are disposed.
+        Try
+            sClient.Send(eMail)
+        Finally
+            exAtt.Dispose()
+            eMail.Dispose()
+            sClient.Dispose()
+        End Try
 
         Label1.Text = "Файл отправлен"
 

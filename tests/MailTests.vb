@@ -2,7 +2,8 @@ Imports System.Text.RegularExpressions
 
 ''' <summary>
 ''' Sends a dump through Button2 to the mail server stand-in (stubs/mail.sh), whose output the
-''' test command keeps in the file named by MAIL_LOG.
+''' test command keeps in the file named by MAIL_LOG. The stand-in takes a message only after
+''' STARTTLS and a login with the password in ERRORER_SMTP_PASSWORD, which the test command sets.
 ''' </summary>
 Public Class MailTests
     Private Const Follows As String = "---------- MESSAGE FOLLOWS ----------"
@@ -23,10 +24,10 @@ Public Class MailTests
         Return form
     End Function
 
-    ' The stand-in prints each line of the message as a Python bytes literal.
+    ' The stand-in prints the last message it received up to its END MESSAGE line.
     Private Function Message(ByVal log As String) As String
         Dim text = log.Substring(log.LastIndexOf(Follows))
-        Return String.Join(vbLf, Regex.Matches(text, "^b'(.*)'$", RegexOptions.Multiline).Cast(Of Match)().Select(Function(m) m.Groups(1).Value))
+        Return text.Substring(0, text.IndexOf("------------ END MESSAGE"))
     End Function
 
     Private Function QuotedPrintable(ByVal encoded As String) As String
