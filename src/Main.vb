@@ -222,21 +222,21 @@ Public Class Main
     ''' code in the stop-code list.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim curentDirectory As String = Environment.SystemDirectory
+        Dim windowsDirectory As String = Environment.SystemDirectory
         ' The Windows folder is the parent of the system folder, for example
         ' "C:\Windows\system32" becomes "C:\Windows".
-        curentDirectory = Path.GetDirectoryName(curentDirectory)
+        windowsDirectory = Path.GetDirectoryName(windowsDirectory)
 
         'Проверка папки мини дамп
-        Dim DirInfo As New System.IO.DirectoryInfo(curentDirectory & "\Minidump")
+        Dim DirInfo As New System.IO.DirectoryInfo(windowsDirectory & "\Minidump")
 
-        ' stat decides which of the two decoding blocks below runs.
-        Dim stat As Boolean = DirInfo.Exists
+        ' minidumpExists decides which of the two decoding blocks below runs.
+        Dim minidumpExists As Boolean = DirInfo.Exists
 
 
         ' Both branches start Label1 with the no-crash text. Only the decoding loop replaces it,
         ' one dump at a time.
-        If stat = False Then
+        If minidumpExists = False Then
             Label1.Text = "Сбой не зафиксирован"
         Else
             Label1.Text = "Сбой не зафиксирован"
@@ -286,55 +286,49 @@ Public Class Main
         SelectBOG()
 
         'Расшифровка мини дампов
-        Dim aAutorName As String
+        Dim startupPath As String
 
         ' Dumps are copied into the startup folder so the acd.exe command line can name them by a
         ' fixed file name.
-        aAutorName = System.Windows.Forms.Application.StartupPath()
+        startupPath = System.Windows.Forms.Application.StartupPath()
 
 
         Dim dInfo As FileInfo
         Dim dFiles() As FileInfo
 
-        If stat = False Then
+        If minidumpExists = False Then
 
-            dFiles = New DirectoryInfo(curentDirectory).GetFiles("*.dmp")
+            dFiles = New DirectoryInfo(windowsDirectory).GetFiles("*.dmp")
 
             For Each dInfo In dFiles
 
                 Label1.Text = "Идет расшифровка..."
 
                 'Дужне поменятся местами файлы (1 файл это файл из системы, а 2 файл это тот что сохраняется)
-                CopyFile(curentDirectory & "\MEMORY.DMP", aAutorName & "\mini.dmp", False)
+                CopyFile(windowsDirectory & "\MEMORY.DMP", startupPath & "\mini.dmp", False)
 
-                Dim WSH2 As New IWshRuntimeLibrary.WshShellClass
+                Dim scriptHost As New IWshRuntimeLibrary.WshShellClass
 
                 ' Exec returns at once: wait until acd.exe has ended (Status 0 is WshRunning)
                 ' before its text is read from the clipboard.
-                Dim Decoder As IWshRuntimeLibrary.WshExec = WSH2.Exec(("acd.exe mini.dmp"))
+                Dim Decoder As IWshRuntimeLibrary.WshExec = scriptHost.Exec("acd.exe mini.dmp")
                 Do While Decoder.Status = 0
                     System.Threading.Thread.Sleep(100)
                 Loop
 
-                Dim UStrip As Object
-
-
-                ' Присваиваем переменной содержимое из буфера 
-
-                UStrip = My.Computer.Clipboard.GetText
-
-                Label1.Text = UStrip
+                ' Присваиваем метке содержимое из буфера 
+                Label1.Text = My.Computer.Clipboard.GetText
 
 
             Next
 
-            DeleteFile(aAutorName & "\mini.dmp")
+            DeleteFile(startupPath & "\mini.dmp")
         End If
 
 
         ' Runs only when the Minidump folder exists. An empty folder gives no iterations, so
         ' Label1 keeps the no-crash text.
-        If stat = True Then
+        If minidumpExists = True Then
 
             dFiles = DirInfo.GetFiles("*.dmp")
 
@@ -344,36 +338,30 @@ Public Class Main
 
                 ' The dump is copied, so it stays in the Minidump folder. Every dump goes to the
                 ' same target name, mini.dmp, which each copy overwrites.
-                CopyFile(curentDirectory & "\Minidump" & "\" & dInfo.Name, aAutorName & "\mini.dmp", False)
+                CopyFile(windowsDirectory & "\Minidump\" & dInfo.Name, startupPath & "\mini.dmp", False)
 
 
-                Dim WSH2 As New IWshRuntimeLibrary.WshShellClass
+                Dim scriptHost As New IWshRuntimeLibrary.WshShellClass
 
                 ' Exec starts acd.exe and returns without waiting for it to finish, so this waits
                 ' until it has ended (Status 0 is WshRunning). The file name on the command line is
                 ' relative and is resolved against the current directory.
-                Dim Decoder As IWshRuntimeLibrary.WshExec = WSH2.Exec(("acd.exe mini.dmp"))
+                Dim Decoder As IWshRuntimeLibrary.WshExec = scriptHost.Exec("acd.exe mini.dmp")
                 Do While Decoder.Status = 0
                     System.Threading.Thread.Sleep(100)
                 Loop
 
-                Dim UStrip As Object
-
-
-                ' Присваиваем переменной содержимое из буфера 
-
-                UStrip = My.Computer.Clipboard.GetText
-
+                ' Присваиваем метке содержимое из буфера 
                 ' Each pass overwrites Label1, so after the loop it shows the text read for the
                 ' last dump processed.
-                Label1.Text = UStrip
+                Label1.Text = My.Computer.Clipboard.GetText
 
 
             Next
 
             ' Deletes the single shared copy after the loop. Win32 DeleteFile returns zero,
             ' without throwing, when the file does not exist.
-            DeleteFile(aAutorName & "\mini.dmp")
+            DeleteFile(startupPath & "\mini.dmp")
 
         End If
 
