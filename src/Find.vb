@@ -1,11 +1,11 @@
 ''' <summary>
-''' Finds a stop code: hands the typed code to the main window as BOG, which selects it in the
-''' BSoD tab.
+''' Finds a stop code: hands the typed code to the main window as StopCode, which selects it in
+''' the BSoD tab.
 ''' </summary>
 Public Class Find
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Main.BOG = TextBox1.Text
-        Main.SelectBOG()
+        Main.StopCode = TextBox1.Text
+        Main.SelectStopCode()
         Me.Close()
     End Sub
 End Class

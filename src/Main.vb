@@ -9,10 +9,10 @@ Imports System.Management 'Для работы с WMI Query
 ''' </summary>
 Public Class Main
     ''' <summary>
-    ''' When this is not empty, SelectBOG selects the ComboBox1 item equal to it. An empty or
+    ''' When this is not empty, SelectStopCode selects the ComboBox1 item equal to it. An empty or
     ''' Nothing value skips that step, because Nothing = "" is True in VB.
     ''' </summary>
-    Public BOG As String
+    Public StopCode As String
     ''' <summary>
     ''' Filled by Read_XML_info. When the XML value is "no", the field keeps its earlier value,
     ''' which is Nothing if it was never set.
@@ -218,8 +218,8 @@ Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Looks for crash dumps and sends each one to acd.exe for decoding. It also selects the BOG
-    ''' code in the stop-code list.
+    ''' Looks for crash dumps and sends each one to acd.exe for decoding. It also selects the
+    ''' StopCode code in the stop-code list.
     ''' </summary>
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim windowsDirectory As String = Environment.SystemDirectory
@@ -282,8 +282,8 @@ Public Class Main
         End If
 
 
-        'Если задана переменная BOG, выделить её в списке ошибок
-        SelectBOG()
+        'Если задана переменная StopCode, выделить её в списке ошибок
+        SelectStopCode()
 
         'Расшифровка мини дампов
         Dim startupPath As String
@@ -368,25 +368,21 @@ Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Selects the ComboBox1 item equal to BOG and brings the BSoD tab to the front. Called by
-    ''' Button1_Click and by Find.
+    ''' Selects the ComboBox1 item equal to StopCode and brings the BSoD tab to the front. Called
+    ''' by Button1_Click and by Find.
     ''' </summary>
-    Public Sub SelectBOG()
-        If BOG = "" Then
+    Public Sub SelectStopCode()
+        If StopCode = "" Then
             'Пустота
         Else
-            Dim Combo As Integer
-            Dim Z As Integer
-            Dim k As Integer
-            ' Every item is compared with BOG. If more than one matched, the last match would stay
-            ' selected.
-            Combo = ComboBox1.Items.Count
-            k = 0
-            For Z = 0 To Combo - 1
-                ' Items(Z) is an Object, so this compares by late binding against the string in
-                ' BOG.
-                If BOG = ComboBox1.Items(Z) Then 'Значение Х
-                    ComboBox1.SelectedIndex = Z 'Выделяем найденный айтем в списке
+            Dim i As Integer
+            ' Every item is compared with StopCode. If more than one matched, the last match would
+            ' stay selected.
+            For i = 0 To ComboBox1.Items.Count - 1
+                ' Items(i) is an Object, so this compares by late binding against the string in
+                ' StopCode.
+                If StopCode = ComboBox1.Items(i) Then 'Значение Х
+                    ComboBox1.SelectedIndex = i 'Выделяем найденный айтем в списке
                     TabControl1.SelectedTab = TabPage1
                 End If
             Next
