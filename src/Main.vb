@@ -397,7 +397,7 @@ Public Class Main
     ''' <summary>
     ''' Brings the form back from the tray and hides the icon while the window is shown.
     ''' </summary>
-    Private Sub ntfSystemInfo_DoubleClick(ByVal sender As System.Object, ByVal e As _
+    Private Sub NotifyIcon1_DoubleClick(ByVal sender As System.Object, ByVal e As _
      System.EventArgs) Handles NotifyIcon1.DoubleClick
 
         NotifyIcon1.Visible = False
