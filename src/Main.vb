@@ -65,10 +65,6 @@ Public Class Main
     Private Sub MyDoc_PrintPage(ByVal sender As Object, _
           ByVal p As System.Drawing.Printing.PrintPageEventArgs)
         Dim afont As New Font("Arial", 14)
-        Dim LeftMargin As Single
-        Dim RightMargin As Single
-        LeftMargin = p.MarginBounds.Left \ 20
-        RightMargin = p.MarginBounds.Right \ 20
 
         ' DrawString wraps the text inside the MarginBounds rectangle. HasMorePages is never set,
         ' so exactly one page is printed and any text that does not fit on it is cut off.
