@@ -486,28 +486,28 @@ Public Class Main
         ' that changes the current directory would change where this file is looked for.
         xmlDoc.Load("Data/comen.xml")
 
-        Dim Nodee As XmlNode = xmlDoc.DocumentElement
-        For Each Nodee In xmlDoc.DocumentElement.ChildNodes
+        Dim Node As XmlNode = xmlDoc.DocumentElement
+        For Each Node In xmlDoc.DocumentElement.ChildNodes
 
-            Select Case Nodee.Name
+            Select Case Node.Name
                 Case "electro"
                     ' XmlNodeList.Item returns Nothing for a missing index. An element without an
                     ' inner element or text makes .Value throw NullReferenceException.
-                    electro = Nodee.ChildNodes.Item(0).ChildNodes.Item(0).Value
+                    electro = Node.ChildNodes.Item(0).ChildNodes.Item(0).Value
                 Case "bsod"
-                    bsod = Nodee.ChildNodes.Item(0).ChildNodes.Item(0).Value
+                    bsod = Node.ChildNodes.Item(0).ChildNodes.Item(0).Value
                 Case "cpu"
-                    cpu = Nodee.ChildNodes.Item(0).ChildNodes.Item(0).Value
+                    cpu = Node.ChildNodes.Item(0).ChildNodes.Item(0).Value
                     ' The second and third inner elements are read only when cpu is not "no". With
                     ' "no", cpu_max and cpu_time keep their previous values.
                     If cpu <> "no" Then
                         ' The text node is converted to Integer implicitly. A non-numeric value
                         ' throws InvalidCastException. "80" gives 80.
-                        cpu_max = Nodee.ChildNodes.Item(1).ChildNodes.Item(0).Value
-                        cpu_time = Nodee.ChildNodes.Item(2).ChildNodes.Item(0).Value
+                        cpu_max = Node.ChildNodes.Item(1).ChildNodes.Item(0).Value
+                        cpu_time = Node.ChildNodes.Item(2).ChildNodes.Item(0).Value
                     End If
                 Case "connect"
-                    connect = Nodee.ChildNodes.Item(0).ChildNodes.Item(0).Value
+                    connect = Node.ChildNodes.Item(0).ChildNodes.Item(0).Value
             End Select
         Next
     End Sub
