@@ -688,7 +688,7 @@ Public Class Main
     ''' stFileName names an existing readable file.
     ''' </summary>
     Public Sub UploadDMP() 'Отправка дампа памяти по почте
-        Dim wf As System.Net.Mime.ContentDisposition
+        Dim disposition As System.Net.Mime.ContentDisposition
         Dim exAtt As System.Net.Mail.Attachment
 
         ' SMTP on port 25 with STARTTLS, so the login and the dump travel encrypted. The account's
@@ -715,12 +715,12 @@ Public Class Main
         ' The Attachment constructor opens the file, so a missing or locked file throws here,
         ' before any mail is built.
         exAtt = New System.Net.Mail.Attachment(fileName, System.Net.Mime.MediaTypeNames.Application.Octet)
-        wf = exAtt.ContentDisposition
+        disposition = exAtt.ContentDisposition
         ' The file's own timestamps are copied into the Content-Disposition header, so the
         ' receiver sees when the dump was created and changed.
-        wf.CreationDate = System.IO.File.GetCreationTime(fileName)
-        wf.ModificationDate = System.IO.File.GetLastWriteTime(fileName)
-        wf.ReadDate = System.IO.File.GetLastAccessTime(fileName)
+        disposition.CreationDate = System.IO.File.GetCreationTime(fileName)
+        disposition.ModificationDate = System.IO.File.GetLastWriteTime(fileName)
+        disposition.ReadDate = System.IO.File.GetLastAccessTime(fileName)
 
         eMail.Attachments.Add(exAtt)
 
