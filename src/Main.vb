@@ -44,13 +44,13 @@ Public Class Main
 
     End Sub
     Private Sub ОПрограммеToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ОПрограммеToolStripMenuItem.Click
-        Dim A As New about
-        A.ShowDialog()
+        Dim dialog As New about
+        dialog.ShowDialog()
     End Sub
 
     Private Sub ПоискToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ПоискToolStripMenuItem.Click
-        Dim B As New Find
-        B.ShowDialog()
+        Dim dialog As New Find
+        dialog.ShowDialog()
     End Sub
 
     Private Sub ПосетитьWebсайтToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ПосетитьWebсайтToolStripMenuItem.Click
@@ -680,8 +680,8 @@ Public Class Main
     End Sub
 
     Private Sub ПроверитьОбновлениеToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ПроверитьОбновлениеToolStripMenuItem.Click
-        Dim N As New update
-        N.ShowDialog()
+        Dim dialog As New update
+        dialog.ShowDialog()
     End Sub
     ''' <summary>
     ''' Mails the dump named by stFileName with the user's address in the body. Precondition:
@@ -804,7 +804,7 @@ Public Class Main
     As Long
 
     Private Sub НастройкиОбновленияToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles НастройкиОбновленияToolStripMenuItem.Click
-        Dim b As New premium
-        b.ShowDialog()
+        Dim dialog As New premium
+        dialog.ShowDialog()
     End Sub
 End Class
