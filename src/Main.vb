@@ -780,22 +780,14 @@ Public Class Main
     ''' <summary>
     ''' ANSI entry point: paths are converted to the system code page, so characters outside it do
     ''' not reach the file system as written. A nonzero result means success and zero means failure.
-    ''' </summary>
-    Private Declare Function MoveFile Lib "kernel32" Alias "MoveFileA" ( _
-    ByVal lpExistingFileName As String, _
-    ByVal lpNewFileName As String) _
-    As Long
-
-    ''' <summary>
-    ''' ANSI entry point like MoveFile. It returns zero when the file cannot be deleted, including
-    ''' when it does not exist.
+    ''' DeleteFile returns zero when the file cannot be deleted, including when it does not exist.
     ''' </summary>
     Private Declare Function DeleteFile Lib "kernel32" Alias "DeleteFileA" ( _
     ByVal lpFileName As String) _
     As Long
 
     ''' <summary>
-    ''' ANSI entry point like MoveFile. With bFailIfExists False it overwrites the target file.
+    ''' ANSI entry point like DeleteFile. With bFailIfExists False it overwrites the target file.
     ''' </summary>
     Private Declare Function CopyFile Lib "kernel32" Alias "CopyFileA" ( _
     ByVal lpExistingFileName As String, _
